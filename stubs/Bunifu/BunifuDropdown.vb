@@ -46,5 +46,10 @@ Namespace Bunifu.Framework.UI
                 list.SelectedIndex = value
             End Set
         End Property
+
+        Protected Overrides Sub OnForeColorChanged(e As EventArgs)
+            list.ForeColor = ForeColor
+            MyBase.OnForeColorChanged(e)
+        End Sub
     End Class
 End Namespace

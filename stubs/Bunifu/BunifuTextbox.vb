@@ -36,5 +36,10 @@ Namespace Bunifu.Framework.UI
             iconBox.SetBounds(4, 4, Height - 8, Height - 8)
             field.SetBounds(Height + 2, (Height - field.Height) \ 2, Math.Max(Width - Height - 6, 0), field.Height)
         End Sub
+
+        Protected Overrides Sub OnForeColorChanged(e As EventArgs)
+            field.ForeColor = ForeColor
+            MyBase.OnForeColorChanged(e)
+        End Sub
     End Class
 End Namespace
