@@ -15,6 +15,7 @@ Namespace Bunifu.Framework.UI
             Controls.Add(list)
             AddHandler list.MouseEnter, Sub() list.BackColor = onHoverColor
             AddHandler list.MouseLeave, Sub() list.BackColor = normal
+            AddHandler list.DropDownClosed, Sub() list.BackColor = normal
         End Sub
 
         Public Property NomalColor As Color

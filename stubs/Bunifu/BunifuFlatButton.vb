@@ -3,7 +3,6 @@ Namespace Bunifu.Framework.UI
     Public Class BunifuFlatButton
         Inherits Control
 
-        Private hovering As Boolean
         Public Property Normalcolor As Color = Color.SeaGreen
         Public Property OnHovercolor As Color = Color.MediumSeaGreen
         Public Property Textcolor As Color = Color.White
@@ -30,6 +29,8 @@ Namespace Bunifu.Framework.UI
 
         Public Sub New()
             SetStyle(ControlStyles.SupportsTransparentBackColor Or ControlStyles.ResizeRedraw Or ControlStyles.OptimizedDoubleBuffer, True)
+            AddHandler MouseEnter, Sub() Invalidate()
+            AddHandler MouseLeave, Sub() Invalidate()
         End Sub
 
         Public Property ButtonText As String
@@ -38,27 +39,12 @@ Namespace Bunifu.Framework.UI
             End Get
             Set(value As String)
                 Text = value
+                Invalidate()
             End Set
         End Property
 
-        Protected Overrides Sub OnTextChanged(e As EventArgs)
-            Invalidate()
-            MyBase.OnTextChanged(e)
-        End Sub
-
-        Protected Overrides Sub OnMouseEnter(e As EventArgs)
-            hovering = True
-            Invalidate()
-            MyBase.OnMouseEnter(e)
-        End Sub
-
-        Protected Overrides Sub OnMouseLeave(e As EventArgs)
-            hovering = False
-            Invalidate()
-            MyBase.OnMouseLeave(e)
-        End Sub
-
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            Dim hovering = ClientRectangle.Contains(PointToClient(MousePosition))
             e.Graphics.Clear(If(hovering, OnHovercolor, Normalcolor))
             Dim textArea = ClientRectangle
             If IconVisible AndAlso Iconimage IsNot Nothing Then

@@ -3,7 +3,6 @@ Namespace Bunifu.Framework.UI
     Public Class BunifuImageButton
         Inherits PictureBox
 
-        Private hovering As Boolean
         ''' <summary>Shown instead of Image while the mouse is over the button, when set.</summary>
         Public Property ImageActive As Image
         ''' <summary>Pixels by which the image grows while the mouse is over the button.</summary>
@@ -11,21 +10,12 @@ Namespace Bunifu.Framework.UI
 
         Public Sub New()
             SetStyle(ControlStyles.SupportsTransparentBackColor, True)
-        End Sub
-
-        Protected Overrides Sub OnMouseEnter(e As EventArgs)
-            hovering = True
-            Invalidate()
-            MyBase.OnMouseEnter(e)
-        End Sub
-
-        Protected Overrides Sub OnMouseLeave(e As EventArgs)
-            hovering = False
-            Invalidate()
-            MyBase.OnMouseLeave(e)
+            AddHandler MouseEnter, Sub() Invalidate()
+            AddHandler MouseLeave, Sub() Invalidate()
         End Sub
 
         Protected Overrides Sub OnPaint(pe As PaintEventArgs)
+            Dim hovering = ClientRectangle.Contains(PointToClient(MousePosition))
             Dim shown = If(hovering AndAlso ImageActive IsNot Nothing, ImageActive, Image)
             If shown Is Nothing Then Return
             Dim inset = If(hovering, 0, Zoom \ 2)

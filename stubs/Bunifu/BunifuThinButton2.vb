@@ -3,7 +3,6 @@ Namespace Bunifu.Framework.UI
     Public Class BunifuThinButton2
         Inherits Control
 
-        Private hovering As Boolean
         Public Property IdleFillColor As Color = Color.White
         Public Property IdleForecolor As Color = Color.SeaGreen
         Public Property IdleLineColor As Color = Color.SeaGreen
@@ -19,6 +18,8 @@ Namespace Bunifu.Framework.UI
 
         Public Sub New()
             SetStyle(ControlStyles.SupportsTransparentBackColor Or ControlStyles.ResizeRedraw Or ControlStyles.OptimizedDoubleBuffer, True)
+            AddHandler MouseEnter, Sub() Invalidate()
+            AddHandler MouseLeave, Sub() Invalidate()
         End Sub
 
         Public Property ButtonText As String
@@ -31,19 +32,8 @@ Namespace Bunifu.Framework.UI
             End Set
         End Property
 
-        Protected Overrides Sub OnMouseEnter(e As EventArgs)
-            hovering = True
-            Invalidate()
-            MyBase.OnMouseEnter(e)
-        End Sub
-
-        Protected Overrides Sub OnMouseLeave(e As EventArgs)
-            hovering = False
-            Invalidate()
-            MyBase.OnMouseLeave(e)
-        End Sub
-
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            Dim hovering = ClientRectangle.Contains(PointToClient(MousePosition))
             e.Graphics.Clear(If(hovering, ActiveFillColor, IdleFillColor))
             Using pen As New Pen(If(hovering, ActiveLineColor, IdleLineColor))
                 e.Graphics.DrawRectangle(pen, 0, 0, Width - 1, Height - 1)

@@ -117,18 +117,19 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub MainButtonsOpenSourceAndStartExitFade()
+    Public Sub MainButtonsStartExitFadeAndOpenSource()
         Using window As New Global.Dorsatra.Main()
             Try
                 window.Show()
                 Pump(Function() window.Opacity = 1)
+                Raise(window.ExitButton, "Click", EventArgs.Empty)
+                Pump(Function() window.Opacity < 1)
+                ' Stopped before the fade ends in Application.Exit.
+                window.FadeOutTimer.Stop()
+
                 Raise(window.SourceButton, "Click", EventArgs.Empty)
                 Pump(Function() Forms.Source.Visible)
                 Assert.False(window.Visible)
-
-                Raise(window.ExitButton, "Click", EventArgs.Empty)
-                Assert.True(window.FadeOutTimer.Enabled)
-                Pump(Function() window.Opacity < 1)
             Finally
                 Forms.Source = Nothing
             End Try
