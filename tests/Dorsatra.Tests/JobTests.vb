@@ -1,6 +1,3 @@
-Imports Dorsatra.My
-Imports Dorsatra.My.MyProject
-
 ''' <summary>
 ''' One short test a job, through the program's own forms as My.Forms and My.Settings join them.
 ''' All tests share one class so that they run one after another on the forms' settings and folders.
@@ -33,8 +30,8 @@ Public Class JobTests
     End Sub
 
     ''' <summary>
-    ''' Where the program's C:\R06 lies. Under Mono a relative path that starts with a drive letter loses
-    ''' it in Directory.Exists, so the tests look the folder up by its full path.
+    ''' Whether the program's C:\R06 exists. Under Mono, Directory.Exists drops the drive letter of a
+    ''' relative path that starts with one, so the tests look the folder up by its full path.
     ''' </summary>
     Private Shared Function WorkFolderExists() As Boolean
         Return Directory.Exists(Path.GetFullPath("C:\R06"))
@@ -42,18 +39,18 @@ Public Class JobTests
 
     <Fact>
     Public Sub StartMakesWorkFolderCountsUpAndOpensMain()
-        Dim splash = Forms.Load
+        Dim splash = MyProject.Forms.Load
         splash.PTimer.Interval = 1
         Try
             splash.Show()
             Assert.True(WorkFolderExists())
             Assert.Equal("Ver. " & Settings.VersionNumber, splash.VerLabel.Text)
-            Pump(Function() Forms.Main.Visible)
+            Pump(Function() MyProject.Forms.Main.Visible)
             Assert.Equal(100, splash.PBar.Value)
             Assert.False(splash.Visible)
         Finally
-            Forms.Load = Nothing
-            Forms.Main = Nothing
+            MyProject.Forms.Load = Nothing
+            MyProject.Forms.Main = Nothing
         End Try
     End Sub
 
@@ -128,10 +125,10 @@ Public Class JobTests
                 window.FadeOutTimer.Stop()
 
                 Raise(window.SourceButton, "Click", EventArgs.Empty)
-                Pump(Function() Forms.Source.Visible)
+                Pump(Function() MyProject.Forms.Source.Visible)
                 Assert.False(window.Visible)
             Finally
-                Forms.Source = Nothing
+                MyProject.Forms.Source = Nothing
             End Try
         End Using
     End Sub
