@@ -72,69 +72,75 @@ Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Every step runs in order on the UI thread, and an exception from any of them skips all later
-    ''' steps. PBar is never reset, so a second click leaves it at 100.
+    ''' Every step runs in order, and an exception from any of them skips all later steps. The
+    ''' download and the extraction run off the UI thread, so the window repaints the status text and
+    ''' the bar between steps; the button stays disabled until the steps end. PBar is never reset, so
+    ''' a second click leaves it at 100.
     ''' </summary>
-    Private Sub DLButton_Click(sender As Object, e As EventArgs) Handles DLButton.Click
-        ProgressBox.Text = "Starting..."
-        'Progress Bar
-        Do While PBar.Value < 25
-            PBar.Value += 1
-        Loop
+    Private Async Sub DLButton_Click(sender As Object, e As EventArgs) Handles DLButton.Click
+        DLButton.Enabled = False
+        Try
+            ProgressBox.Text = "Starting..."
+            'Progress Bar
+            Do While PBar.Value < 25
+                PBar.Value += 1
+            Loop
 
-        ' This clears the earlier copy first, because ExtractToDirectory throws if a file it would
-        ' write already exists.
-        If My.Computer.FileSystem.DirectoryExists(CheckDir) Then
-            My.Computer.FileSystem.DeleteDirectory(CheckDir, FileIO.DeleteDirectoryOption.DeleteAllContents)
-        End If
+            ' This clears the earlier copy first, because ExtractToDirectory throws if a file it would
+            ' write already exists.
+            If My.Computer.FileSystem.DirectoryExists(CheckDir) Then
+                My.Computer.FileSystem.DeleteDirectory(CheckDir, FileIO.DeleteDirectoryOption.DeleteAllContents)
+            End If
 
-        If My.Computer.FileSystem.DirectoryExists("C:\R06") Then
+            If My.Computer.FileSystem.DirectoryExists("C:\R06") Then
+                My.Computer.FileSystem.DeleteDirectory("C:\R06", FileIO.DeleteDirectoryOption.DeleteAllContents)
+            End If
+
+            ' This is created fresh so the download has an empty folder when My.Settings.DLFile points
+            ' inside it.
+            My.Computer.FileSystem.CreateDirectory("C:\R06")
+
+            ProgressBox.Text = "Downloading..."
+
+            Await Task.Run(Sub() My.Computer.Network.DownloadFile(My.Settings.DLSource, My.Settings.DLFile))
+
+            Do While PBar.Value < 50
+                PBar.Value += 1
+            Loop
+
+            ProgressBox.Text = "Downloaded!"
+
+            Do While PBar.Value < 60
+                PBar.Value += 1
+            Loop
+
+            ProgressBox.Text = "Extracting Files..."
+
+            Await Task.Run(Sub() IO.Compression.ZipFile.ExtractToDirectory(My.Settings.DLFile, MoveDir))
+
+            Do While PBar.Value < 75
+                PBar.Value += 1
+            Loop
+
+            ProgressBox.Text = "Extracted!"
+
+            Do While PBar.Value < 85
+                PBar.Value += 1
+            Loop
+
+            ProgressBox.Text = "Cleaning..."
+
+            ' This removes the temporary folder together with anything downloaded into it.
             My.Computer.FileSystem.DeleteDirectory("C:\R06", FileIO.DeleteDirectoryOption.DeleteAllContents)
-        End If
 
-        ' This is created fresh so the download has an empty folder when My.Settings.DLFile points
-        ' inside it.
-        My.Computer.FileSystem.CreateDirectory("C:\R06")
+            Do While PBar.Value < 100
+                PBar.Value += 1
+            Loop
 
-        ProgressBox.Text = "Downloading..."
-
-        My.Computer.Network.DownloadFile(My.Settings.DLSource, My.Settings.DLFile)
-
-        Do While PBar.Value < 50
-            PBar.Value += 1
-        Loop
-
-        ProgressBox.Text = "Downloaded!"
-
-        Do While PBar.Value < 60
-            PBar.Value += 1
-        Loop
-
-        ProgressBox.Text = "Extracting Files..."
-
-        IO.Compression.ZipFile.ExtractToDirectory(My.Settings.DLFile, MoveDir)
-
-        Do While PBar.Value < 75
-            PBar.Value += 1
-        Loop
-
-        ProgressBox.Text = "Extracted!"
-
-        Do While PBar.Value < 85
-            PBar.Value += 1
-        Loop
-
-        ProgressBox.Text = "Cleaning..."
-
-        ' This removes the temporary folder together with anything downloaded into it.
-        My.Computer.FileSystem.DeleteDirectory("C:\R06", FileIO.DeleteDirectoryOption.DeleteAllContents)
-
-        Do While PBar.Value < 100
-            PBar.Value += 1
-        Loop
-
-        ProgressBox.Text = "Complete!"
-
+            ProgressBox.Text = "Complete!"
+        Finally
+            DLButton.Enabled = True
+        End Try
     End Sub
 
 #Region "Source Fade Out"

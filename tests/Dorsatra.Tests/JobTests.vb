@@ -65,8 +65,14 @@ Public Class JobTests
         Settings.DLFile = "C:\R06\Other-Files.zip"
         Settings.DesktopCheck = "\Other-Files-master"
         Dim unpacked = Path.Combine(FileIO.SpecialDirectories.Desktop, "Other-Files-master")
+        ' The program's message loop runs the click's steps after each wait, as Application.Run does.
+        Threading.SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
         Using window As New Global.Dorsatra.Main()
             Raise(window.DLButton, "Click", EventArgs.Empty)
+            ' The click returns to the message loop while the download runs, with the button disabled.
+            Assert.Equal("Downloading...", window.ProgressBox.Text)
+            Assert.False(window.DLButton.Enabled)
+            Pump(Function() window.DLButton.Enabled)
             Assert.True(File.Exists(Path.Combine(unpacked, "readme.txt")))
             Assert.False(WorkFolderExists())
             Assert.Equal("Complete!", window.ProgressBox.Text)
@@ -74,6 +80,7 @@ Public Class JobTests
 
             File.WriteAllText(Path.Combine(unpacked, "stale.txt"), "earlier copy")
             Raise(window.DLButton, "Click", EventArgs.Empty)
+            Pump(Function() window.DLButton.Enabled)
             Assert.False(File.Exists(Path.Combine(unpacked, "stale.txt")))
             Assert.True(File.Exists(Path.Combine(unpacked, "readme.txt")))
             Assert.Equal("Complete!", window.ProgressBox.Text)
