@@ -25,11 +25,7 @@ Public Class Load
 
     Private Sub Me_MouseMove(sender As Object, e As MouseEventArgs) Handles GPanel.MouseMove
         If IsFormBeingDragged Then
-            Dim point As Point = New Point()
-            point.X = Me.Location.X + (e.X - MouseDownX)
-            point.Y = Me.Location.Y + (e.Y - MouseDownY)
-            Me.Location = point
-            point = Nothing
+            Me.Location = New Point(Me.Location.X + (e.X - MouseDownX), Me.Location.Y + (e.Y - MouseDownY))
         End If
     End Sub
 

@@ -27,14 +27,9 @@ Public Class Main
 
     Private Sub Me_MouseMove(sender As Object, e As MouseEventArgs) Handles GPanel.MouseMove
         If IsFormBeingDragged Then
-            Dim p As Point
-            p = New Point
             ' The panel-relative offset from the grab point moves the form so the cursor stays on
             ' the same spot.
-            p.X = Me.Location.X + (e.X - MouseDownX)
-            p.Y = Me.Location.Y + (e.Y - MouseDownY)
-            Me.Location = p
-            p = Nothing
+            Me.Location = New Point(Me.Location.X + (e.X - MouseDownX), Me.Location.Y + (e.Y - MouseDownY))
         End If
     End Sub
 

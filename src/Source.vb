@@ -21,14 +21,9 @@ Public Class Source
 
     Private Sub Me_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles GPanel.MouseMove
         If IsFormBeingDragged Then
-            Dim temp As Point
-            temp = New Point
             ' The cursor's offset from the press point moves the window by the same amount, so the
             ' grabbed spot stays under the cursor.
-            temp.X = Me.Location.X + (e.X - MouseDownX)
-            temp.Y = Me.Location.Y + (e.Y - MouseDownY)
-            Me.Location = temp
-            temp = Nothing
+            Me.Location = New Point(Me.Location.X + (e.X - MouseDownX), Me.Location.Y + (e.Y - MouseDownY))
         End If
     End Sub
 
