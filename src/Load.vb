@@ -9,7 +9,7 @@ Public Class Load
     ''' <summary>
     ''' Panel coordinates serve as form offsets because the panel fills the form from (0,0).
     ''' </summary>
-    Private Sub Me_MouseDown(sender As Object, e As MouseEventArgs) Handles GPanel.MouseDown
+    Private Sub GPanel_MouseDown(sender As Object, e As MouseEventArgs) Handles GPanel.MouseDown
         If e.Button = MouseButtons.Left Then
             IsFormBeingDragged = True
             MouseDownX = e.X
@@ -17,13 +17,13 @@ Public Class Load
         End If
     End Sub
 
-    Private Sub Me_MouseUp(sender As Object, e As MouseEventArgs) Handles GPanel.MouseUp
+    Private Sub GPanel_MouseUp(sender As Object, e As MouseEventArgs) Handles GPanel.MouseUp
         If e.Button = MouseButtons.Left Then
             IsFormBeingDragged = False
         End If
     End Sub
 
-    Private Sub Me_MouseMove(sender As Object, e As MouseEventArgs) Handles GPanel.MouseMove
+    Private Sub GPanel_MouseMove(sender As Object, e As MouseEventArgs) Handles GPanel.MouseMove
         If IsFormBeingDragged Then
             Me.Location = New Point(Me.Location.X + (e.X - MouseDownX), Me.Location.Y + (e.Y - MouseDownY))
         End If

@@ -11,7 +11,7 @@ Public Class Main
     ''' </summary>
     Dim CheckDir = My.Computer.FileSystem.SpecialDirectories.Desktop + My.Settings.DesktopCheck
 
-    Private Sub Me_MouseDown(sender As Object, e As MouseEventArgs) Handles GPanel.MouseDown
+    Private Sub GPanel_MouseDown(sender As Object, e As MouseEventArgs) Handles GPanel.MouseDown
         If e.Button = MouseButtons.Left Then
             IsFormBeingDragged = True
             MouseDownX = e.X
@@ -19,13 +19,13 @@ Public Class Main
         End If
     End Sub
 
-    Private Sub Me_MouseUp(sender As Object, e As MouseEventArgs) Handles GPanel.MouseUp
+    Private Sub GPanel_MouseUp(sender As Object, e As MouseEventArgs) Handles GPanel.MouseUp
         If e.Button = MouseButtons.Left Then
             IsFormBeingDragged = False
         End If
     End Sub
 
-    Private Sub Me_MouseMove(sender As Object, e As MouseEventArgs) Handles GPanel.MouseMove
+    Private Sub GPanel_MouseMove(sender As Object, e As MouseEventArgs) Handles GPanel.MouseMove
         If IsFormBeingDragged Then
             ' The panel-relative offset from the grab point moves the form so the cursor stays on
             ' the same spot.

@@ -7,19 +7,19 @@ Public Class Source
     ''' Dragging starts only from the gradient header panel and only with the left button; the press
     ''' point is kept in panel coordinates.
     ''' </summary>
-    Private Sub Me_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles GPanel.MouseDown
+    Private Sub GPanel_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles GPanel.MouseDown
         If e.Button <> MouseButtons.Left Then Exit Sub
         IsFormBeingDragged = True
         MouseDownX = e.X
         MouseDownY = e.Y
     End Sub
 
-    Private Sub Me_MouseUp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles GPanel.MouseUp
+    Private Sub GPanel_MouseUp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles GPanel.MouseUp
         If e.Button <> MouseButtons.Left Then Exit Sub
         IsFormBeingDragged = False
     End Sub
 
-    Private Sub Me_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles GPanel.MouseMove
+    Private Sub GPanel_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles GPanel.MouseMove
         If IsFormBeingDragged Then
             ' The cursor's offset from the press point moves the window by the same amount, so the
             ' grabbed spot stays under the cursor.
